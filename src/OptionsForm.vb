@@ -22,7 +22,7 @@ Public Class OptionsForm
                 gpImages.Visible = True
                 gpText.Visible = False
             End If
-            If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "WEBEnabled", "0") = "1" Then
+            If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "WebEnabled", "0") = "1" Then
                 rdoWEB.Checked = True
                 gpRSS.Visible = False
                 gpWeb.Visible = True
