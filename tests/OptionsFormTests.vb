@@ -4,10 +4,11 @@
 
 Public Class OptionsFormTests
 
-    Private Const KeyName As String = "HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver"
+    Private Const SubKeyName As String = "Software\Welvelia\CorporateScreenSaver"
+    Private Const KeyName As String = "HKEY_CURRENT_USER\" & SubKeyName
 
     Public Sub New()
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Welvelia\CorporateScreenSaver", False)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(SubKeyName, False)
     End Sub
 
     Private Shared Sub Save(ByVal name As String, ByVal value As Object)
@@ -136,7 +137,7 @@ Public Class OptionsFormTests
         Find(form, "rdoImages").Checked = True
         Find(form, "cancelButton1").PerformClick()
         Assert.True(form.IsDisposed)
-        Assert.Null(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Welvelia\CorporateScreenSaver"))
+        Assert.Null(Microsoft.Win32.Registry.CurrentUser.OpenSubKey(SubKeyName))
     End Sub
 
     <Fact>
