@@ -6,6 +6,7 @@ Public Class OptionsForm
             backgroundImageFolderTextBox.Text = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "RSSBackgroundPath", ""))
             rssFeedTextBox.Text = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "RSSFeed", ""))
             txtImagePath.Text = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "ImagePath", ""))
+            txtNewsPath.Text = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "NewsPath", ""))
             If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "RSSEnabled", "0") = "1" Then
                 rdoRSS.Checked = True
                 gpRSS.Visible = True

@@ -111,6 +111,8 @@ Public Class OptionsFormTests
         For i As Integer = 0 To 2
             Save("WebPage" & i, "http://localhost/" & i)
         Next
+        ' The hidden text source's file stays as saved.
+        Save("NewsPath", "/srv/news.txt")
         Dim form As OptionsForm = Shown()
         Find(form, "rdoWEB").Checked = True
         Find(form, "lstWeb").SelectedIndex = 0
@@ -125,6 +127,7 @@ Public Class OptionsFormTests
         Assert.Equal("http://localhost/feed.xml", Saved("RSSFeed"))
         Assert.Equal("/srv/backgrounds", Saved("RSSBackgroundPath"))
         Assert.Equal("/srv/images", Saved("ImagePath"))
+        Assert.Equal("/srv/news.txt", Saved("NewsPath"))
         Assert.Equal({"0", "1", "0"}, {Saved("RSSEnabled"), Saved("ImagesEnabled"), Saved("WebEnabled")})
         Assert.Equal(2, Saved("WebPageCount"))
         Assert.Equal({"http://localhost/1", "http://localhost/2", ""}, {Saved("WebPage0"), Saved("WebPage1"), Saved("WebPage2")})
