@@ -57,7 +57,7 @@ Partial Class OptionsForm
         Me.Button1 = New System.Windows.Forms.Button
         Me.txtNewsPath = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.applyButton = New System.Windows.Forms.Button
+        Me.aboutButton = New System.Windows.Forms.Button
         Me.cancelButton1 = New System.Windows.Forms.Button
         Me.okButton = New System.Windows.Forms.Button
         Me.gpRSS.SuspendLayout()
@@ -414,16 +414,16 @@ Partial Class OptionsForm
         Me.Label3.TabIndex = 2
         Me.Label3.Text = "Path to Text News file :"
         '
-        'applyButton
+        'aboutButton
         '
-        Me.applyButton.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.applyButton.BackColor = System.Drawing.SystemColors.ButtonFace
-        Me.applyButton.Location = New System.Drawing.Point(135, 369)
-        Me.applyButton.Name = "applyButton"
-        Me.applyButton.Size = New System.Drawing.Size(75, 23)
-        Me.applyButton.TabIndex = 19
-        Me.applyButton.Text = "About"
-        Me.applyButton.UseVisualStyleBackColor = False
+        Me.aboutButton.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.aboutButton.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.aboutButton.Location = New System.Drawing.Point(135, 369)
+        Me.aboutButton.Name = "aboutButton"
+        Me.aboutButton.Size = New System.Drawing.Size(75, 23)
+        Me.aboutButton.TabIndex = 19
+        Me.aboutButton.Text = "About"
+        Me.aboutButton.UseVisualStyleBackColor = False
         '
         'cancelButton1
         '
@@ -455,7 +455,7 @@ Partial Class OptionsForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(791, 746)
-        Me.Controls.Add(Me.applyButton)
+        Me.Controls.Add(Me.aboutButton)
         Me.Controls.Add(Me.cancelButton1)
         Me.Controls.Add(Me.okButton)
         Me.Controls.Add(Me.gpText)
@@ -518,7 +518,7 @@ Partial Class OptionsForm
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents txtNewsPath As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents applyButton As System.Windows.Forms.Button
+    Friend WithEvents aboutButton As System.Windows.Forms.Button
     Friend WithEvents cancelButton1 As System.Windows.Forms.Button
     Friend WithEvents okButton As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label

@@ -55,8 +55,8 @@ Public Class OptionsForm
         Me.Width = 412
 
         Me.Height = 439
-        applyButton.Top = 373
-        applyButton.Left = 125
+        aboutButton.Top = 373
+        aboutButton.Left = 125
         okButton.Left = 219
         okButton.Top = 373
         cancelButton1.Left = 308
@@ -195,8 +195,7 @@ Public Class OptionsForm
         End If
     End Sub
 
-    Private Sub applyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles applyButton.Click
-        ' Despite its name, this button is labeled About and opens the about box modally.
+    Private Sub aboutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aboutButton.Click
         frmAbout.ShowDialog()
     End Sub
 

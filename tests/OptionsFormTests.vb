@@ -182,7 +182,7 @@ Public Class OptionsFormTests
                 version = Find(about, "lblVersion").Text
                 Find(about, "okButton").PerformClick()
             End Sub))
-        Find(form, "applyButton").PerformClick()
+        Find(form, "aboutButton").PerformClick()
 
         Assert.Equal("Welvelia Corporate Screen Saver", product)
         Assert.Equal("Version " & GetType(OptionsForm).Assembly.GetName().Version.ToString(), version)
