@@ -23,7 +23,7 @@ Partial Class OptionsForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OptionsForm))
-        Me.backgroundImageOpenFileDialog = New System.Windows.Forms.OpenFileDialog
+        Me.newsOpenFileDialog = New System.Windows.Forms.OpenFileDialog
         Me.backgroundImageFolderBrowser = New System.Windows.Forms.FolderBrowserDialog
         Me.rdoRSS = New System.Windows.Forms.RadioButton
         Me.gpRSS = New System.Windows.Forms.GroupBox
@@ -54,7 +54,7 @@ Partial Class OptionsForm
         Me.Label2 = New System.Windows.Forms.Label
         Me.rdoText = New System.Windows.Forms.RadioButton
         Me.gpText = New System.Windows.Forms.GroupBox
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnBrowseNews = New System.Windows.Forms.Button
         Me.txtNewsPath = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
         Me.aboutButton = New System.Windows.Forms.Button
@@ -69,7 +69,7 @@ Partial Class OptionsForm
         Me.gpText.SuspendLayout()
         Me.SuspendLayout()
         '
-        'backgroundImageOpenFileDialog
+        'newsOpenFileDialog
         '
         '
         'backgroundImageFolderBrowser
@@ -375,7 +375,7 @@ Partial Class OptionsForm
         'gpText
         '
         Me.gpText.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.gpText.Controls.Add(Me.Button1)
+        Me.gpText.Controls.Add(Me.btnBrowseNews)
         Me.gpText.Controls.Add(Me.txtNewsPath)
         Me.gpText.Controls.Add(Me.Label3)
         Me.gpText.Location = New System.Drawing.Point(415, 72)
@@ -385,16 +385,16 @@ Partial Class OptionsForm
         Me.gpText.TabStop = False
         Me.gpText.Text = "Text News File"
         '
-        'Button1
+        'btnBrowseNews
         '
-        Me.Button1.AutoSize = True
-        Me.Button1.BackColor = System.Drawing.SystemColors.ButtonFace
-        Me.Button1.Location = New System.Drawing.Point(7, 68)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "Browse..."
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btnBrowseNews.AutoSize = True
+        Me.btnBrowseNews.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.btnBrowseNews.Location = New System.Drawing.Point(7, 68)
+        Me.btnBrowseNews.Name = "btnBrowseNews"
+        Me.btnBrowseNews.Size = New System.Drawing.Size(75, 23)
+        Me.btnBrowseNews.TabIndex = 0
+        Me.btnBrowseNews.Text = "Browse..."
+        Me.btnBrowseNews.UseVisualStyleBackColor = False
         '
         'txtNewsPath
         '
@@ -487,7 +487,7 @@ Partial Class OptionsForm
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents backgroundImageOpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents newsOpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents backgroundImageFolderBrowser As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents rdoRSS As System.Windows.Forms.RadioButton
     Friend WithEvents gpRSS As System.Windows.Forms.GroupBox
@@ -515,7 +515,7 @@ Partial Class OptionsForm
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents rdoText As System.Windows.Forms.RadioButton
     Friend WithEvents gpText As System.Windows.Forms.GroupBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnBrowseNews As System.Windows.Forms.Button
     Friend WithEvents txtNewsPath As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents aboutButton As System.Windows.Forms.Button

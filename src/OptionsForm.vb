@@ -245,12 +245,12 @@ Public Class OptionsForm
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnBrowseNews_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseNews.Click
         Dim result As DialogResult
-        result = backgroundImageOpenFileDialog.ShowDialog()
+        result = newsOpenFileDialog.ShowDialog()
 
         If result = DialogResult.OK Then
-            txtNewsPath.Text = backgroundImageOpenFileDialog.FileName
+            txtNewsPath.Text = newsOpenFileDialog.FileName
             UpdateApply()
         End If
 
