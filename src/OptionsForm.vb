@@ -160,7 +160,7 @@ Public Class OptionsForm
         UpdateApply()
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoRSS.CheckedChanged
+    Private Sub rdoRSS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoRSS.CheckedChanged
         If rdoRSS.Checked Then
             gpRSS.Visible = True
             gpWeb.Visible = False
