@@ -38,7 +38,7 @@ Partial Class OptionsForm
         Me.backgroundImageLabel = New System.Windows.Forms.Label
         Me.gpImages = New System.Windows.Forms.GroupBox
         Me.Label5 = New System.Windows.Forms.Label
-        Me.GroupBox5 = New System.Windows.Forms.GroupBox
+        Me.imagePathGroupBox = New System.Windows.Forms.GroupBox
         Me.btnBrowseImages = New System.Windows.Forms.Button
         Me.txtImagePath = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
@@ -64,7 +64,7 @@ Partial Class OptionsForm
         Me.rssGroupBox.SuspendLayout()
         Me.imageGroupBox.SuspendLayout()
         Me.gpImages.SuspendLayout()
-        Me.GroupBox5.SuspendLayout()
+        Me.imagePathGroupBox.SuspendLayout()
         Me.gpWeb.SuspendLayout()
         Me.gpText.SuspendLayout()
         Me.SuspendLayout()
@@ -197,7 +197,7 @@ Partial Class OptionsForm
         'gpImages
         '
         Me.gpImages.Controls.Add(Me.Label5)
-        Me.gpImages.Controls.Add(Me.GroupBox5)
+        Me.gpImages.Controls.Add(Me.imagePathGroupBox)
         Me.gpImages.Location = New System.Drawing.Point(415, 186)
         Me.gpImages.Name = "gpImages"
         Me.gpImages.Size = New System.Drawing.Size(372, 274)
@@ -214,18 +214,18 @@ Partial Class OptionsForm
         Me.Label5.Text = "This will display all images located in the selected folder in sequence with an a" & _
             "pproximate 20 second delay between images."
         '
-        'GroupBox5
+        'imagePathGroupBox
         '
-        Me.GroupBox5.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.GroupBox5.Controls.Add(Me.btnBrowseImages)
-        Me.GroupBox5.Controls.Add(Me.txtImagePath)
-        Me.GroupBox5.Controls.Add(Me.Label4)
-        Me.GroupBox5.Location = New System.Drawing.Point(13, 81)
-        Me.GroupBox5.Name = "GroupBox5"
-        Me.GroupBox5.Size = New System.Drawing.Size(340, 107)
-        Me.GroupBox5.TabIndex = 11
-        Me.GroupBox5.TabStop = False
-        Me.GroupBox5.Text = "Background Images"
+        Me.imagePathGroupBox.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.imagePathGroupBox.Controls.Add(Me.btnBrowseImages)
+        Me.imagePathGroupBox.Controls.Add(Me.txtImagePath)
+        Me.imagePathGroupBox.Controls.Add(Me.Label4)
+        Me.imagePathGroupBox.Location = New System.Drawing.Point(13, 81)
+        Me.imagePathGroupBox.Name = "imagePathGroupBox"
+        Me.imagePathGroupBox.Size = New System.Drawing.Size(340, 107)
+        Me.imagePathGroupBox.TabIndex = 11
+        Me.imagePathGroupBox.TabStop = False
+        Me.imagePathGroupBox.Text = "Background Images"
         '
         'btnBrowseImages
         '
@@ -477,8 +477,8 @@ Partial Class OptionsForm
         Me.imageGroupBox.ResumeLayout(False)
         Me.imageGroupBox.PerformLayout()
         Me.gpImages.ResumeLayout(False)
-        Me.GroupBox5.ResumeLayout(False)
-        Me.GroupBox5.PerformLayout()
+        Me.imagePathGroupBox.ResumeLayout(False)
+        Me.imagePathGroupBox.PerformLayout()
         Me.gpWeb.ResumeLayout(False)
         Me.gpWeb.PerformLayout()
         Me.gpText.ResumeLayout(False)
@@ -504,7 +504,7 @@ Partial Class OptionsForm
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtWebPath As System.Windows.Forms.TextBox
     Friend WithEvents gpImages As System.Windows.Forms.GroupBox
-    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents imagePathGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents btnBrowseImages As System.Windows.Forms.Button
     Friend WithEvents txtImagePath As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label

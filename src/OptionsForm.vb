@@ -256,7 +256,7 @@ Public Class OptionsForm
 
     End Sub
 
-    Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox5.Enter
+    Private Sub imagePathGroupBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles imagePathGroupBox.Enter
 
     End Sub
 
