@@ -108,11 +108,11 @@ Public Class OptionsForm
 
         i = 0
 
-        Dim stringholder As String
-        For Each stringholder In lstWeb.Items
+        Dim webPage As String
+        For Each webPage In lstWeb.Items
             ' Concatenating the Integer with & adds no leading space, so these names match the
             ' ones Load builds with Trim(Str(i)).
-            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "WebPage" & i, stringholder)
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Welvelia\CorporateScreenSaver", "WebPage" & i, webPage)
             i = i + 1
         Next
 
